@@ -1,0 +1,119 @@
+' This file holds functions in Module "fclsValidate" used for _
+' invalid formatted input to the text boxes.
+
+Module fclsValidate
+
+    Public Function Validate16BitInput(ByVal s As String) As Boolean
+        ' for validation of input string being a number between 0x0000 and 0xffff (0 - 65535)
+
+        Dim strNumber As Integer
+
+        ' IsNumeric also accepts forms such as "&HFF" and "2.5", and CInt turns them into 255 and
+        ' 2 (rounding to even), so both pass.
+        If IsNumeric(s) Then
+            strNumber = CInt(s)
+        Else
+            ' The -1 sentinel lets the single range test below reject both non-numeric and
+            ' negative input.
+            strNumber = -1
+        End If
+
+        If (strNumber < 0) Or (strNumber > &HFFFF) Then
+            Beep()
+            MessageBox.Show("Value must be Numeric between 0 and 65535 (0xFFFF)!", "Input Error", _
+                            MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' caller does a focus setting
+            Return False
+        Else
+            Return True
+        End If
+
+    End Function
+
+    Public Function Validate8BitInput(ByVal s As String) As Boolean
+        ' for validation of input string being a number between 0x00 and 0xff (0 - 255)
+
+        Dim strNumber As Integer
+
+        If IsNumeric(s) Then
+            strNumber = CInt(s)
+        Else
+            strNumber = -1
+        End If
+
+        If (strNumber < 0) Or (strNumber > &HFF) Then
+            Beep()
+            MessageBox.Show("Value must be Numeric between 0 and 255 (0xFF)!", "Input Error", _
+                            MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' caller does a focus setting
+            Return False
+        Else
+            Return True
+        End If
+
+    End Function
+
+
+    Public Function Validate8BitHexInput(ByVal s As String) As Boolean
+        ' for validation of input string being a hex number between 0x00 and 0xff (0 - 255)
+
+        Dim strNumber As Integer
+        Dim val As Char
+        Dim val2 As Char
+
+        ' Only the first two characters are checked. A single character is paired with "0", so "A"
+        ' passes as &HA = 10, while "123" reaches CInt as &H123 = 291 and is rejected.
+        val = s(0)
+        If Len(s) > 1 Then
+            val2 = s(1)
+        Else
+            val2 = "0"c
+        End If
+
+        If System.Uri.IsHexDigit(val) And System.Uri.IsHexDigit(val2) Then
+            strNumber = CInt("&H" + s)
+        Else
+            strNumber = -1
+        End If
+
+        If (strNumber < 0) Or (strNumber > &HFF) Then
+            Beep()
+            MessageBox.Show("Value must be Hex Numeric between 0 and FF!", "Input Error", _
+                            MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        Else
+            Return True
+        End If
+
+    End Function
+
+    Public Function Byte2Str(ByVal b As Byte, ByVal type As Integer) As String
+        ' This function returns a string for the keypress char routine
+        ' so that caller does not have to duplicate code
+
+        ' if type = 0 then return decimal val
+        ' if type !=0 then return hex val (0-f)
+
+        Dim retStr As String
+
+        ' Pads to two characters, so &HA gives "0A" and 7 gives "07". Decimal values of 100 or
+        ' more stay three digits.
+        If type <> 0 Then
+            If (b <= &HF) Then
+                retStr = "0" + Hex(b)
+            Else
+                retStr = Hex(b)
+            End If
+        Else
+            If (b <= &H9) Then
+                retStr = "0" & b
+            Else
+                retStr = CStr(b)
+            End If
+        End If
+
+        Return retStr
+
+    End Function
+
+End Module
