@@ -198,7 +198,7 @@ Public Class fclsMain
             boolWDogOpen = False
             lblUserMessage.Text = " WDog Close - Successful"
 
-            UpdateInfoStatusPage(True)
+            UpdateInfoStatusPage(False)
 
         End If
 
@@ -400,6 +400,7 @@ Public Class fclsMain
         temp.Y += 86
         frmTimers.Location = temp
         frmTimers.ShowDialog(Me)
+        frmTimers.Dispose()
 
     End Sub
 
@@ -413,6 +414,7 @@ Public Class fclsMain
         temp.Y += 76
         frmTempTickle.Location = temp
         frmTempTickle.ShowDialog(Me)
+        frmTempTickle.Dispose()
 
     End Sub
 
@@ -426,6 +428,7 @@ Public Class fclsMain
         temp.Y += 86
         frmIO.Location = temp
         frmIO.ShowDialog(Me)
+        frmIO.Dispose()
 
     End Sub
 
@@ -439,6 +442,7 @@ Public Class fclsMain
         temp.Y += 86
         frmCheckIo.Location = temp
         frmCheckIo.ShowDialog(Me)
+        frmCheckIo.Dispose()
 
     End Sub
 
@@ -453,6 +457,7 @@ Public Class fclsMain
         temp.Y += 86
         frmUsbNvCode.Location = temp
         frmUsbNvCode.ShowDialog(Me)
+        frmUsbNvCode.Dispose()
 
     End Sub
 
@@ -465,6 +470,7 @@ Public Class fclsMain
         temp.Y += 86
         frmEthernetIOptions.Location = temp
         frmEthernetIOptions.ShowDialog(Me)
+        frmEthernetIOptions.Dispose()
     End Sub
 
     Private Sub mnuHelp_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelp_About.Click
@@ -477,6 +483,7 @@ Public Class fclsMain
         temp.Y += 86
         frmhelpAbout.Location = temp
         frmhelpAbout.ShowDialog(Me)
+        frmhelpAbout.Dispose()
 
     End Sub
 
