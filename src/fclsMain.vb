@@ -264,7 +264,7 @@ Public Class fclsMain
                 listboxForceWDogTypes.SelectedIndex = iForceWDogType
 
             End If
-            ' When defmsg is False, the message set by the open attempt is kept.
+            ' When defmsg is False, the message set by the open or close is kept.
             If defmsg Then lblUserMessage.Text = " Must use DEVICE_OPEN to access WDog for Reads and Writes"
 
         Else

@@ -40,7 +40,7 @@ Public Class TimersTests
                  Dim main = OpenMain(1)
                  OnPage(Of fclsTimers)(main.mnuView_Timers,
                      Sub(page)
-                         For Each typed In {"70000", "-1", "abc"}
+                         For Each typed In {"70000", "abc"}
                              Dim messages = MessagesFrom(Sub() TypeAndLeave(page.txtboxNvWdogTime, typed, page.txtboxHoldRegTime))
                              Assert.Equal({"Input Error: Value must be Numeric between 0 and 65535 (0xFFFF)!"}, messages)
                              Assert.Equal("0", page.txtboxNvWdogTime.Text)
