@@ -291,14 +291,17 @@ int WD_GetDigitalIn(int wdHandle, int *pExtCount, int *pDi, int iFlag)
     return WD_OK;
 }
 
+/* The bits of mask in old, replaced by those of value. */
+static int replace_bits(int old, int mask, int value) { return (old & ~mask) | (value & mask); }
+
 /* The PCI cards have PCI relays instead, and the external serial card has no AUX relay. */
 int WD_GetSetAuxRelay(int wdHandle, int iRelaySet, int *pRelayGet)
 {
     CARD_OR_FAIL(wdHandle);
     if (c->type == 2 || c->type == 4 || c->type == 7) return WD_INVALID_COMMAND;
-    if (iRelaySet & 0x100) c->auxBits = (c->auxBits & ~0x1) | (iRelaySet & 0x1);
-    if (iRelaySet & 0x200) c->auxBits = (c->auxBits & ~0x6) | (iRelaySet & 0x6);
-    if (iRelaySet & 0x800) c->auxBits = (c->auxBits & ~0x80) | (iRelaySet & 0x80);
+    if (iRelaySet & 0x100) c->auxBits = replace_bits(c->auxBits, 0x1, iRelaySet);
+    if (iRelaySet & 0x200) c->auxBits = replace_bits(c->auxBits, 0x6, iRelaySet);
+    if (iRelaySet & 0x800) c->auxBits = replace_bits(c->auxBits, 0x80, iRelaySet);
     *pRelayGet = c->auxBits;
     return WD_OK;
 }
@@ -306,8 +309,8 @@ int WD_GetSetAuxRelay(int wdHandle, int iRelaySet, int *pRelayGet)
 int WD_GetSetPciRelays(int wdHandle, int iRelaySet, int *pRelayGet)
 {
     CARD_OR_FAIL(wdHandle);
-    if (iRelaySet & 0x100) c->pciRelays = (c->pciRelays & ~0x1) | (iRelaySet & 0x1);
-    if (iRelaySet & 0x200) c->pciRelays = (c->pciRelays & ~0x2) | (iRelaySet & 0x2);
+    if (iRelaySet & 0x100) c->pciRelays = replace_bits(c->pciRelays, 0x1, iRelaySet);
+    if (iRelaySet & 0x200) c->pciRelays = replace_bits(c->pciRelays, 0x2, iRelaySet);
     if (iRelaySet & 0x800) c->pciNvInvert = (iRelaySet & 0x10) != 0;
     *pRelayGet = c->pciRelays | (c->pciNvInvert ? 0x20 : 0);
     return WD_OK;

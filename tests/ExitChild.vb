@@ -5,9 +5,7 @@
 ''' </summary>
 Module ExitChild
     Sub Main(args As String())
-        Dim main As New EvroLio.fclsMain
-        main.Show()
-        main.mnuDevice_Open.PerformClick()
+        Dim main = OpenMain()
         Dim handle As Integer = EvroLio.PCI_WD_DLL_Int.wdHandle
         AddHandler AppDomain.CurrentDomain.ProcessExit,
             Sub()

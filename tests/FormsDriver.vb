@@ -43,10 +43,8 @@ Module FormsDriver
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
-    ''' <summary>
-    ''' Calls open, which shows a modal dialog of type T, runs act on that dialog and closes it.
-    ''' </summary>
-    Sub WithDialog(Of T As Form)(open As Action, act As Action(Of T))
+    ''' <summary>Opens the modal page of type T under a menu item, runs act on it and closes it.</summary>
+    Sub OnPage(Of T As Form)(item As MenuItem, act As Action(Of T))
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim seen As Boolean = False
         Using poll As New System.Windows.Forms.Timer()
@@ -65,7 +63,7 @@ Module FormsDriver
                                       End Try
                                   End Sub
             poll.Start()
-            open()
+            item.PerformClick()
         End Using
         If failure IsNot Nothing Then failure.Throw()
         Assert.True(seen, GetType(T).Name & " was not shown")
@@ -105,11 +103,6 @@ Module FormsDriver
     Sub Finish(main As EvroLio.fclsMain)
         main.mnuDevice_Close.PerformClick()
         main.Hide()
-    End Sub
-
-    ''' <summary>Opens the page under a View menu item, runs act on it and closes it.</summary>
-    Sub OnPage(Of T As Form)(item As MenuItem, act As Action(Of T))
-        WithDialog(Of T)(Sub() item.PerformClick(), act)
     End Sub
 
     ''' <summary>A control that the form keeps private, found by its name.</summary>

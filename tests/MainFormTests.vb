@@ -114,7 +114,7 @@ Public Class MainFormTests
         OnUi(Sub()
                  Dim main As New fclsMain
                  main.Show()
-                 WithDialog(Of fclsHelp_about)(Sub() main.mnuHelp_About.PerformClick(),
+                 OnPage(Of fclsHelp_about)(main.mnuHelp_About,
                      Sub(about)
                          Assert.Equal("PC WDog Config", about.lblProductName.Text)
                          Assert.Equal("Version 1.0.0", about.lblVersion.Text)
