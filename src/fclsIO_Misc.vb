@@ -212,6 +212,9 @@ Public Class fclsIO_Misc
     End Sub
 
     Private Sub txtboxRelayTime_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtboxRelayTime.Leave
+        ' Without an NV relay pulse (save box disabled) this box keeps the "N/A" DisplayRstRelayPulse put there.
+        If Not chboxResetRelayPulse.Enabled Then Exit Sub
+
         If Not fclsValidate.Validate8BitInput(txtboxRelayTime.Text) Then
             txtboxRelayTime.Text = "0"
         End If

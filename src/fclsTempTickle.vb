@@ -54,6 +54,7 @@ Public Class fclsTempTickle
         'Get Watch Dog NV Temp Backup Offset
         iErrNo = WD_GetSetNvTempOffset(wdHandle, 0, 0, iNvBackup)
         txtboxNvTempOff.Text = iNvBackup            'Display the NV Temp Offset Count
+        iNvOffset = iNvBackup                       'Save writes the offset shown
 
         Call InitShowLowTempOptions(2)              'Get and Show the Temp/Tickle Options
     End Sub
@@ -169,6 +170,7 @@ Public Class fclsTempTickle
         If iTemp < 0 Or iTemp > 31 Then
             MessageBox.Show("Value must be Numeric between 0 and 31 (0x1F)!", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtboxNvTempOff.Text = "0"
+            iNvOffset = 0
         Else
             iNvOffset = iTemp
         End If

@@ -62,8 +62,9 @@ Module fclsValidate
         Dim val2 As Char
 
         ' Only the first two characters are checked. A single character is paired with "0", so "A"
-        ' passes as &HA = 10, while "123" reaches CInt as &H123 = 291 and is rejected.
-        val = s(0)
+        ' passes as &HA = 10, while "123" reaches CInt as &H123 = 291 and is rejected. An empty
+        ' string leaves val as Chr(0), which is not a hex digit, so it is rejected too.
+        If Len(s) > 0 Then val = s(0)
         If Len(s) > 1 Then
             val2 = s(1)
         Else

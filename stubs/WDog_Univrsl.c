@@ -4,7 +4,9 @@
  * can ask for (types 1, 2, 4, 5, 6 and 7; none of type 3) with fixed DIP switches and firmware,
  * and serves the calls the forms make on that state. Sensor readings come from the environment,
  * read at each call: WDOG_TEMP_C (degrees C, e.g. 25.5), WDOG_ANALOG_IN (0-255),
- * WDOG_DIGITAL_IN (0/1) and WDOG_PCI_DIGITAL_IN (0-15).
+ * WDOG_DIGITAL_IN (0/1) and WDOG_PCI_DIGITAL_IN (0-15). The Ethernet-USB card (type 5), whose DIP
+ * switches take the address from NV memory, starts with 192.168.1.60, mask 255.255.255.0 and
+ * gateway 192.168.1.1 both active and in NV: the defaults the Ethernet page puts back.
  * Build: gcc -shared -fPIC -o libWDog_Univrsl.so WDog_Univrsl.c -lm
  */
 #include <math.h>
@@ -48,6 +50,7 @@ static int forcedCom;
 static int initialized;
 
 static const unsigned char mac[6] = {0x00, 0x1B, 0x2C, 0x3D, 0x4E, 0x5F};
+static const unsigned char startIp[3][4] = {{192, 168, 1, 60}, {255, 255, 255, 0}, {192, 168, 1, 1}};
 
 static void init_cards(void)
 {
@@ -61,6 +64,10 @@ static void init_cards(void)
         memset(c->userCode, 0xFF, sizeof c->userCode);
         c->nvBuzzTime = 250;
         c->udpPort = 55108;
+        if (c->type == 5) {
+            memcpy(c->ip, startIp, sizeof startIp);
+            memcpy(c->nvIp, startIp, sizeof startIp);
+        }
     }
 }
 

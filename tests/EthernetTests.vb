@@ -10,8 +10,13 @@ Public Class EthernetTests
     Sub AddressSavedToNvAndActivated_ShowsInBothPlaces_AndClearNvZeroesIt()
         OnUi(Sub()
                  Dim main = OpenMain(5)
+                 Assert.True(main.chboxEtherEnable.Checked)
+                 Assert.True(main.chboxIpAssigned.Checked)
                  OnPage(Of fclsEthernet)(main.mnuView_Ethernet,
                      Sub(page)
+                         Assert.Empty(MessagesFrom(Sub() page.btnSaveData.Focus()))
+                         Assert.Equal("192.168.1.60", Shown(page.txtboxCurIp0, page.txtboxCurIp1, page.txtboxCurIp2, page.txtboxCurIp3))
+                         Assert.Equal("192.168.1.60", Shown(page.lblNvIp0, page.lblNvIp1, page.lblNvIp2, page.lblNvIp3))
                          Dim typed = {"10", "20", "30", "40", "255", "255", "255", "0", "10", "20", "30", "1"}
                          Dim boxes = {page.txtboxCurIp0, page.txtboxCurIp1, page.txtboxCurIp2, page.txtboxCurIp3,
                                       page.txtboxSubnet0, page.txtboxSubnet1, page.txtboxSubnet2, page.txtboxSubnet3,

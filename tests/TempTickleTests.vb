@@ -41,6 +41,13 @@ Public Class TempTickleTests
                          Assert.Equal(ticks + 1, CInt(page.lblTickleCount.Text))
                          Assert.False(page.chboxClearResetCount.Checked)
                      End Sub)
+                 OnPage(Of fclsTempTickle)(main.mnuView_TempTickle,
+                     Sub(page)
+                         page.chboxNvTempOffet.Checked = True
+                         page.btnSaveData.PerformClick()
+                         page.btnReloadPageData.PerformClick()
+                         Assert.Equal("7", page.txtboxNvTempOff.Text)
+                     End Sub)
                  Finish(main)
              End Sub)
     End Sub
@@ -82,8 +89,13 @@ Public Class TempTickleTests
                  Dim main = OpenMain(1)
                  OnPage(Of fclsTempTickle)(main.mnuView_TempTickle,
                      Sub(page)
+                         TypeAndLeave(page.txtboxNvTempOff, "9", page.txtboxHysTemp)
                          Assert.Equal({"Input Error: Value must be Numeric between 0 and 31 (0x1F)!"},
                                       MessagesFrom(Sub() TypeAndLeave(page.txtboxNvTempOff, "40", page.txtboxHysTemp)))
+                         Assert.Equal("0", page.txtboxNvTempOff.Text)
+                         page.chboxNvTempOffet.Checked = True
+                         page.btnSaveData.PerformClick()
+                         page.btnReloadPageData.PerformClick()
                          Assert.Equal("0", page.txtboxNvTempOff.Text)
                          Assert.Equal({"Input Error: Temp Values must be Numeric between -40 and 30 (Degress C)!"},
                                       MessagesFrom(Sub() TypeAndLeave(page.txtboxLowTemp1, "31", page.txtboxHysTemp)))

@@ -37,6 +37,9 @@ Public Class UserNvCodeTests
                          Assert.Equal({"Input Error: Value must be Hex Numeric between 0 and FF!"},
                                       MessagesFrom(Sub() TypeAndLeave(page.txtboxNv2, "G1", page.txtboxNv1)))
                          Assert.Equal("0", page.txtboxNv2.Text)
+                         Assert.Equal({"Input Error: Value must be Hex Numeric between 0 and FF!"},
+                                      MessagesFrom(Sub() TypeAndLeave(page.txtboxNv2, "", page.txtboxNv1)))
+                         Assert.Equal("0", page.txtboxNv2.Text)
                      End Sub)
                  Finish(main)
              End Sub)
