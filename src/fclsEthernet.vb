@@ -203,15 +203,15 @@ Public Class fclsEthernet
     ''' </summary>
     Private Function ValidateIpInput(ByVal s As String, ByVal index As Integer) As Boolean
         Dim ip As Integer
-        Select Case (IsNumeric(s))
+        Select Case (IsNumeric(s) AndAlso Math.Abs(CDbl(s)) < Integer.MaxValue)
             Case True
                 ip = CInt(s)
             Case Else
                 ip = -1
         End Select
 
-        ' Any byte must be 0 to 255, and a non-number counts as -1 so it fails here. Only the
-        ' first byte (index 0) is also barred from being 0.
+        ' Any byte must be 0 to 255, and a non-number or one too large for CInt (such as "9E9")
+        ' counts as -1 so it fails here. Only the first byte (index 0) is also barred from being 0.
         If ip < 0 Or ip > 255 Then
             Beep()
             MessageBox.Show("Value must be Numeric between 0 and 255!", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)

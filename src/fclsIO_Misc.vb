@@ -279,7 +279,9 @@ Public Class fclsIO_Misc
 
         '********* AUX Relay ********************
         intAuxCtrl = 0
-        If fclsMain.boolWDogTypeIsPCI Then
+        ' PCI relay 1 only where DisplayAuxRelay found no AUX relay (reset group disabled), as
+        ' the page shows.
+        If fclsMain.boolWDogTypeIsPCI And Not grpboxAuxRelayAtReset.Enabled Then
             If radbutAuxRelayInvertPonYes.Checked Or _
                               radbutAuxRelayInvertPonNo.Checked Then
                 ' 2080 is 2048 Or 32. Adding 16 selects invert.
@@ -289,7 +291,7 @@ Public Class fclsIO_Misc
                 End If
                 intRet = PCI_WD_DLL_Int.WD_GetSetPciRelays(PCI_WD_DLL_Int.wdHandle, intAuxCtrl, intStatus)
             End If
-        Else 'Onboard hardware
+        Else 'Onboard hardware, or a PCI card whose firmware has the AUX relay
             'Reset option
             If Not radbutAuxAtResetNoChange.Checked Then
                 ' 512 asks for the reset option to be written. With neither 2 nor 4 set, it stores

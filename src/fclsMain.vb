@@ -177,9 +177,10 @@ Public Class fclsMain
         Else
             Beep()
             boolWDogOpen = False
+            If (openStat2 = 0) Then WD_Close(wdHandle)  ' the open went through though the port failed
 
             ' A nonzero Integer counts as True here. A port failure is reported in preference to
-            ' an open failure, even though the open was still attempted.
+            ' an open failure; an open that still went through was closed above.
             If (openStat1) Then
                 lblUserMessage.Text = " FATAL ERROR - Could not Open Com Port: " & iForceComPortNum
             Else

@@ -65,7 +65,7 @@ Public Class fclsTempTickle
         'First validate the option - Firmware compatability
         If fclsMain.intWDogTypeNum <> 1 Then
             opt = 1
-        ElseIf (fclsMain.intWDogVersionMajor < 3 Or fclsMain.intWDogVersionMinor < 10) Then
+        ElseIf (fclsMain.intWDogVersionMajor < 3 Or (fclsMain.intWDogVersionMajor = 3 And fclsMain.intWDogVersionMinor < 10)) Then
             opt = 1
         End If
 
@@ -161,7 +161,7 @@ Public Class fclsTempTickle
         Dim iTemp As Integer
 
         'Validate this value - Numeric integer between 0 and 31
-        If IsNumeric(txt) Then
+        If IsNumeric(txt) AndAlso Math.Abs(CDbl(txt)) < Integer.MaxValue Then
             iTemp = txtboxNvTempOff.Text
         Else
             iTemp = -1
@@ -194,6 +194,8 @@ Public Class fclsTempTickle
                 txtboxLowTemp1.Text = iLowTemp1
                 txtboxLowTemp1.Focus()
             End If
+        Else
+            txtboxLowTemp1.Text = iLowTemp1    'Refused: show the value Save writes
         End If
     End Sub
 
@@ -215,6 +217,8 @@ Public Class fclsTempTickle
                 txtboxLowTemp2.Text = iLowTemp2
                 txtboxLowTemp2.Focus()
             End If
+        Else
+            txtboxLowTemp2.Text = iLowTemp2    'Refused: show the value Save writes
         End If
     End Sub
 
@@ -222,7 +226,7 @@ Public Class fclsTempTickle
         Dim iTemp As Integer
 
         'Validate the entry - Numeric integer between -40 and 30
-        If IsNumeric(entry) Then
+        If IsNumeric(entry) AndAlso Math.Abs(CDbl(entry)) < Integer.MaxValue Then
             iTemp = entry
         Else
             ' 9999 is the error marker. It lies outside -40..30, so callers can test for it and

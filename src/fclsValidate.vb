@@ -10,11 +10,11 @@ Module fclsValidate
 
         ' IsNumeric also accepts forms such as "&HFF" and "2.5", and CInt turns them into 255 and
         ' 2 (rounding to even), so both pass.
-        If IsNumeric(s) Then
+        If IsNumeric(s) AndAlso Math.Abs(CDbl(s)) < Integer.MaxValue Then
             strNumber = CInt(s)
         Else
-            ' The -1 sentinel lets the single range test below reject both non-numeric and
-            ' negative input.
+            ' The -1 sentinel lets the single range test below reject non-numeric input, numbers
+            ' too large for CInt (such as "9E9") and negative input.
             strNumber = -1
         End If
 
@@ -35,7 +35,7 @@ Module fclsValidate
 
         Dim strNumber As Integer
 
-        If IsNumeric(s) Then
+        If IsNumeric(s) AndAlso Math.Abs(CDbl(s)) < Integer.MaxValue Then
             strNumber = CInt(s)
         Else
             strNumber = -1
@@ -61,9 +61,10 @@ Module fclsValidate
         Dim val As Char
         Dim val2 As Char
 
-        ' Only the first two characters are checked. A single character is paired with "0", so "A"
-        ' passes as &HA = 10, while "123" reaches CInt as &H123 = 291 and is rejected. An empty
-        ' string leaves val as Chr(0), which is not a hex digit, so it is rejected too.
+        ' The first two characters are checked, then the whole text is parsed as hex. A single
+        ' character is paired with "0", so "A" passes as &HA = 10, while "123" parses as &H123 = 291
+        ' and is rejected, as is text that does not parse, such as "12G". An empty string leaves
+        ' val as Chr(0), which is not a hex digit, so it is rejected too.
         If Len(s) > 0 Then val = s(0)
         If Len(s) > 1 Then
             val2 = s(1)
@@ -72,7 +73,7 @@ Module fclsValidate
         End If
 
         If System.Uri.IsHexDigit(val) And System.Uri.IsHexDigit(val2) Then
-            strNumber = CInt("&H" + s)
+            If Not Integer.TryParse(s, Globalization.NumberStyles.AllowHexSpecifier, Nothing, strNumber) Then strNumber = -1
         Else
             strNumber = -1
         End If

@@ -79,6 +79,9 @@ Public Class TempTickleTests
                          Assert.Equal("DISabled", page.lblOptionStatusText.Text)
                          Assert.False(page.chkboxBuzzTemp1.Checked)
                      End Sub)
+                 ' As if the USB card had firmware 4.02, newer than 3.10: the options stay offered.
+                 fclsMain.intWDogVersionMajor = 4 : fclsMain.intWDogVersionMinor = 2
+                 OnPage(Of fclsTempTickle)(main.mnuView_TempTickle, Sub(page) Assert.True(page.grpbxLowTmpOpt.Enabled))
                  Finish(main)
              End Sub)
     End Sub
@@ -97,8 +100,10 @@ Public Class TempTickleTests
                          page.btnSaveData.PerformClick()
                          page.btnReloadPageData.PerformClick()
                          Assert.Equal("0", page.txtboxNvTempOff.Text)
+                         Dim lowTemp1 = page.txtboxLowTemp1.Text
                          Assert.Equal({"Input Error: Temp Values must be Numeric between -40 and 30 (Degress C)!"},
                                       MessagesFrom(Sub() TypeAndLeave(page.txtboxLowTemp1, "31", page.txtboxHysTemp)))
+                         Assert.Equal(lowTemp1, page.txtboxLowTemp1.Text)
                          TypeAndLeave(page.txtboxLowTemp1, "0", page.txtboxHysTemp)
                          Assert.Equal({"Input Error: Temp2 Value can NOT be greater then Temp Value1!"},
                                       MessagesFrom(Sub() TypeAndLeave(page.txtboxLowTemp2, "10", page.txtboxHysTemp)))

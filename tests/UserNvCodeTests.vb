@@ -40,6 +40,9 @@ Public Class UserNvCodeTests
                          Assert.Equal({"Input Error: Value must be Hex Numeric between 0 and FF!"},
                                       MessagesFrom(Sub() TypeAndLeave(page.txtboxNv2, "", page.txtboxNv1)))
                          Assert.Equal("0", page.txtboxNv2.Text)
+                         Assert.Equal({"Input Error: Value must be Hex Numeric between 0 and FF!"},
+                                      MessagesFrom(Sub() TypeAndLeave(page.txtboxNv2, "12G", page.txtboxNv1)))
+                         Assert.Equal("0", page.txtboxNv2.Text)
                      End Sub)
                  Finish(main)
              End Sub)
