@@ -27,36 +27,36 @@ Public Class fclsTimers
     ''' </summary>
     Private Sub UpdateTimerPage()
         Dim RetVal As Integer
-        Dim wdStatus, lnpod, lPodTime, lHldTime, lNVTime As Integer
-        Dim PodInterval, BusNbr, SlotNbr, Revision, WdVendId, WdDevId As Integer
-        RetVal = PCI_WD_DLL_Int.WD_GetDeviceInfo(PCI_WD_DLL_Int.wdHandle, WdVendId, WdDevId, BusNbr, SlotNbr, Revision)
-        RetVal = PCI_WD_DLL_Int.WD_GetPowerOnDlyTimes(PCI_WD_DLL_Int.wdHandle, PodInterval, lNVTime)
-        RetVal = PCI_WD_DLL_Int.WD_GetWdogTimes(PCI_WD_DLL_Int.wdHandle, lPodTime, lnpod, lHldTime, wdStatus)
+        Dim lDipSwTime, lNvWdogTime, lWdogTime, lHldTime, lNvPodTime As Integer
+        Dim PodInterval, FirmwareVer, TickleCount, DiagBits, DevStatus, DipSwitch As Integer
+        RetVal = PCI_WD_DLL_Int.WD_GetDeviceInfo(PCI_WD_DLL_Int.wdHandle, DevStatus, DipSwitch, FirmwareVer, TickleCount, DiagBits)
+        RetVal = PCI_WD_DLL_Int.WD_GetPowerOnDlyTimes(PCI_WD_DLL_Int.wdHandle, PodInterval, lNvPodTime)
+        RetVal = PCI_WD_DLL_Int.WD_GetWdogTimes(PCI_WD_DLL_Int.wdHandle, lWdogTime, lNvWdogTime, lHldTime, lDipSwTime)
         ' Clearing these keeps a reload from leaving an earlier save or tickle choice armed.
         chboxSaveNvPod.Checked = False
         chBoxSaveHoldRegTime.Checked = False
         chboxSaveNvWdogTime.Checked = False
         chboxForceTickle.Checked = False
         ' Option Strict Off lets the integer act as a test: nonzero shows seconds, and zero shows
-        ' N/A with bit &H4 of WdVendId picking the text.
+        ' N/A with the POD DSW bit of the status picking the text.
         If (PodInterval) Then
             lblCurPodTimeVal.Text = PodInterval & " seconds"
         Else
-            If (WdVendId And 4) Then
+            If (DevStatus And PCI_WD_DLL_Int.WD_STAT_POD_DSW_DELAY) Then
                 lblCurPodTimeVal.Text = "N/A - POD DSW"
             Else
                 lblCurPodTimeVal.Text = "N/A - WD Active"
             End If
         End If
 
-        txtboxNvPodTime.Text = lNVTime
+        txtboxNvPodTime.Text = lNvPodTime
         ' Re-enabled on every refresh, so a disable from an earlier read does not persist.
         chboxForceTickle.Enabled = True
         ' &HFFFF is taken as having no watchdog time to show.
-        If (lPodTime <> &HFFFF) Then
-            lblCurWdogTimeVal.Text = lPodTime & " seconds"
+        If (lWdogTime <> &HFFFF) Then
+            lblCurWdogTimeVal.Text = lWdogTime & " seconds"
         Else
-            If (WdVendId And CInt(&H4)) Then
+            If (DevStatus And PCI_WD_DLL_Int.WD_STAT_POD_DSW_DELAY) Then
                 lblCurWdogTimeVal.Text = "N/A - POD DSW"
             Else
                 lblCurWdogTimeVal.Text = "N/A - POD Active"
@@ -64,7 +64,7 @@ Public Class fclsTimers
             End If
         End If
         txtboxHoldRegTime.Text = lHldTime
-        txtboxNvWdogTime.Text = lnpod
+        txtboxNvWdogTime.Text = lNvWdogTime
 
     End Sub
 
@@ -94,34 +94,34 @@ Public Class fclsTimers
     End Sub
 
     Private Sub btnSaveData_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveData.Click
-        Dim PodTime, SaveFlgs, HldRgTime, NvPodTime, RetVal As Integer
+        Dim NvPodTime, SaveFlgs, ResFlag, HldRgTime, NvWdogTime, Tempw, Tempf, Tickles, RetVal As Integer
 
         'Check If "Save to NV" flags are true,
         'if so set them in the structure passed back,
         'then call the NV save routine.
         If (chboxSaveNvPod.Checked = True) Then
             ' Val reads leading digits only: "12a" gives 12 and empty text gives 0.
-            PodTime = Val(txtboxNvPodTime.Text)
-            SaveFlgs = 2
-            RetVal = PCI_WD_DLL_Int.WD_SetPowerOnDlyTimes(PCI_WD_DLL_Int.wdHandle, 0, PodTime, SaveFlgs, HldRgTime)
+            NvPodTime = Val(txtboxNvPodTime.Text)
+            SaveFlgs = PCI_WD_DLL_Int.WD_POD_SETNVPOD
+            RetVal = PCI_WD_DLL_Int.WD_SetPowerOnDlyTimes(PCI_WD_DLL_Int.wdHandle, 0, NvPodTime, SaveFlgs, ResFlag)
         End If
-        ' Resetting here keeps the 2 from the POD save out of the watchdog mask.
+        ' Resetting here keeps WD_POD_SETNVPOD from the POD save out of the watchdog mask.
         SaveFlgs = 0
         If (chBoxSaveHoldRegTime.Checked) Then
             ' Bit 1 selects the holding register and bit 2 NV memory; both checked gives 3.
-            SaveFlgs = SaveFlgs Or 1
+            SaveFlgs = SaveFlgs Or PCI_WD_DLL_Int.WD_SET_TIMEOUT
         End If
         If (chboxSaveNvWdogTime.Checked) Then
-            SaveFlgs = SaveFlgs Or 2
+            SaveFlgs = SaveFlgs Or PCI_WD_DLL_Int.WD_SETNV_TIMEOUT
         End If
         ' Zero means neither box is checked, so no watchdog save is made.
         If (SaveFlgs) Then
-            PodTime = Val(txtboxHoldRegTime.Text)
-            NvPodTime = Val(txtboxNvWdogTime.Text)
-            RetVal = PCI_WD_DLL_Int.WD_SetWdogTimes(PCI_WD_DLL_Int.wdHandle, PodTime, NvPodTime, SaveFlgs)
+            HldRgTime = Val(txtboxHoldRegTime.Text)
+            NvWdogTime = Val(txtboxNvWdogTime.Text)
+            RetVal = PCI_WD_DLL_Int.WD_SetWdogTimes(PCI_WD_DLL_Int.wdHandle, HldRgTime, NvWdogTime, SaveFlgs)
         End If
         If (chboxForceTickle.Checked = True) Then
-            RetVal = PCI_WD_DLL_Int.WD_GetTempTickle(PCI_WD_DLL_Int.wdHandle, PodTime, NvPodTime, HldRgTime)
+            RetVal = PCI_WD_DLL_Int.WD_GetTempTickle(PCI_WD_DLL_Int.wdHandle, Tempw, Tempf, Tickles)
 
         End If
     End Sub
