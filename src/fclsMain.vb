@@ -10,7 +10,7 @@ Public Class fclsMain
     Public Shared intWDogVersionMajor As Integer
     Public Shared intWDogVersionMinor As Integer
     Public iForceComPortNum As Integer = 0
-    Public iLastForceComeSelectIndex As Integer = 0
+    Public iLastForceComSelectIndex As Integer = 0
     Public iForceWDogType As Integer = 0
     ''' <summary>
     ''' Indexed by the type number from WD_GetWDogType, so that number must stay in 0..7. The order
@@ -119,7 +119,7 @@ Public Class fclsMain
 
     Private Sub mnuDevice_Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDevice_Open.Click
 
-        Dim tempVar As Integer
+        Dim comPortNum As Integer
         Dim openStat2 As Integer
         Dim openStat1 As Integer
 
@@ -162,17 +162,16 @@ Public Class fclsMain
 
             boolWDogOpen = True
             lblUserMessage.Text = " WDog Open - Success - Type = " & strWDogTypes(intWDogTypeNum)
-            ' Types 2, 3 and 4 are the PCI, PCI TYPE2 and PCIe entries.
-            If intWDogTypeNum = 2 Or intWDogTypeNum = 4 Or intWDogTypeNum = 3 Then
+            If intWDogTypeNum = WDogTypes.WD_TYPE_PCI Or intWDogTypeNum = WDogTypes.WD_TYPE_PCI_EXP Or intWDogTypeNum = WDogTypes.WD_TYPE_PCI_TYP2 Then
                 boolWDogTypeIsPCI = True
             Else
                 boolWDogTypeIsPCI = False
             End If
-            wdStatus = WD_GetComPortNum(wdHandle, tempVar)
+            wdStatus = WD_GetComPortNum(wdHandle, comPortNum)
             ' True converts to -1 when combined with an Integer, so the test is nonzero only when
-            ' the port number is nonzero and the type is internal or external serial (6 or 7).
-            If tempVar And (intWDogTypeNum = 6 Or intWDogTypeNum = 7) Then
-                lblUserMessage.Text = lblUserMessage.Text & " - COM Port = " & tempVar
+            ' the port number is nonzero and the type is internal or external serial.
+            If comPortNum And (intWDogTypeNum = WDogTypes.WD_TYPE_INT_SER Or intWDogTypeNum = WDogTypes.WD_TYPE_EXT_SER) Then
+                lblUserMessage.Text = lblUserMessage.Text & " - COM Port = " & comPortNum
             End If
         Else
             Beep()
@@ -216,9 +215,9 @@ Public Class fclsMain
         Dim index As Integer
         Dim majorVersion As Byte
         Dim ipDiag As Integer
-        Dim ethCtrl As Integer
+        Dim tickleCount As Integer
         Dim dipSwitch As Integer
-        Dim wdConfig As Integer
+        Dim devStatus As Integer
         ' This is a local variable, so the result of WD_GetDeviceInfo does not change the
         ' module-level wdStatus.
         Dim wdStatus As Integer
@@ -261,7 +260,7 @@ Public Class fclsMain
                 lstboxComPorts.SelectedIndex = 0
                 listboxForceWDogTypes.SelectedIndex = 0
             Else
-                lstboxComPorts.SelectedIndex = iLastForceComeSelectIndex
+                lstboxComPorts.SelectedIndex = iLastForceComSelectIndex
                 listboxForceWDogTypes.SelectedIndex = iForceWDogType
 
             End If
@@ -273,13 +272,13 @@ Public Class fclsMain
             mnuDevice_Open.Enabled = False
             mnuDevice_Close.Enabled = True
             mnuView_Top.Enabled = True
-            ' Only type 5 (ETH_USB) has Ethernet options.
-            If intWDogTypeNum = 5 Then
+            ' Only ETH_USB has Ethernet options.
+            If intWDogTypeNum = WDogTypes.WD_TYPE_ETH_USB Then
                 mnuView_Ethernet.Enabled = True
             Else
                 mnuView_Ethernet.Enabled = False
             End If
-            wdStatus = WD_GetDeviceInfo(wdHandle, wdConfig, dipSwitch, rawVerNum, ethCtrl, ipDiag)
+            wdStatus = WD_GetDeviceInfo(wdHandle, devStatus, dipSwitch, rawVerNum, tickleCount, ipDiag)
             ' Boxes are cleared first because only set bits check them. Otherwise the results of
             ' an earlier refresh would remain.
             chboxActiveArmed.Checked = False
@@ -290,25 +289,25 @@ Public Class fclsMain
             chboxIpAssigned.Checked = False
             ' Bit 0 chooses between armed and power-on-delay, so exactly one of these two boxes is
             ' checked.
-            If wdConfig And 1 Then
+            If devStatus And WD_STAT_ACTIVE_ARMED Then
                 chboxActiveArmed.Checked = True
             Else
                 chboxPodActive.Checked = True
             End If
-            If wdConfig And 4 Then
+            If devStatus And WD_STAT_POD_DSW_DELAY Then
                 chboxDSwPodDelay.Checked = True
             End If
-            If wdConfig And 8 Then
+            If devStatus And WD_STAT_CMD_DISABLED Then
                 chboxWDogDisabled.Checked = True
             End If
             ' On non-Ethernet types, the Ethernet boxes are greyed in SkyBlue and stay unchecked.
-            If intWDogTypeNum = 5 Then
+            If intWDogTypeNum = WDogTypes.WD_TYPE_ETH_USB Then
                 chboxEtherEnable.ForeColor = Color.Black
                 chboxIpAssigned.ForeColor = Color.Black
-                If wdConfig And 32 Then
+                If devStatus And WD_STAT_ETH_ENABLED Then
                     chboxEtherEnable.Checked = True
                 End If
-                If wdConfig And 64 Then
+                If devStatus And WD_STAT_ETH_IP_SET Then
                     chboxIpAssigned.Checked = True
                 End If
             Else
@@ -338,29 +337,29 @@ Public Class fclsMain
             chboxNvWriteErr.Checked = False
             chboxMacInvalid.Checked = False
             chboxArpError.Checked = False
-            If ipDiag And 1 Then
+            If ipDiag And WD_DIAG_TEMP_OK Then
                 chboxTempOK.Checked = True
             End If
-            If ipDiag And 2 Then
+            If ipDiag And WD_DIAG_NVMEM_OK Then
                 chboxNvMemory.Checked = True
             End If
-            If ipDiag And 8 Then
+            If ipDiag And WD_DIAG_NV_CORRUPTED Then
                 chboxNvCorrupt.Checked = True
             End If
-            If ipDiag And 32 Then
+            If ipDiag And WD_DIAG_NV_WRITE_FAIL Then
                 chboxNvWriteErr.Checked = True
             End If
-            If intWDogTypeNum = 5 Then
+            If intWDogTypeNum = WDogTypes.WD_TYPE_ETH_USB Then
                 chboxEthernetOK.ForeColor = Color.Black
                 chboxMacInvalid.ForeColor = Color.Black
                 chboxArpError.ForeColor = Color.Black
-                If ipDiag And 4 Then
+                If ipDiag And WD_DIAG_ETHER_OK Then
                     chboxEthernetOK.Checked = True
                 End If
-                If ipDiag And 16 Then
+                If ipDiag And WD_DIAG_MAC_INVALID Then
                     chboxMacInvalid.Checked = True
                 End If
-                If ipDiag And 64 Then
+                If ipDiag And WD_DIAG_ARP_ERROR Then
                     chboxArpError.Checked = True
                 End If
             Else
@@ -372,13 +371,13 @@ Public Class fclsMain
 
             ' For type 0 or any type not listed here, the switch labels keep their previous text.
             Select Case intWDogTypeNum
-                Case 1
+                Case WDogTypes.WD_TYPE_USB_V1
                     ShowUSBv1Switches(dipSwitch)
-                Case 2, 3, 4
+                Case WDogTypes.WD_TYPE_PCI, WDogTypes.WD_TYPE_PCI_TYP2, WDogTypes.WD_TYPE_PCI_EXP
                     ShowPciSwitches(dipSwitch)
-                Case 6, 7
+                Case WDogTypes.WD_TYPE_INT_SER, WDogTypes.WD_TYPE_EXT_SER
                     ShowInExSerialSwitches(dipSwitch)
-                Case 5
+                Case WDogTypes.WD_TYPE_ETH_USB
                     ShowEthUsbSwitches(dipSwitch)
             End Select
 
@@ -498,31 +497,31 @@ Public Class fclsMain
     ''' </summary>
     Private Sub ShowUSBv1Switches(ByVal iDipSw As Integer)
         ' Create Message for SW1
-        If iDipSw And 128 Then
+        If iDipSw And WD_DSW_PASSIVE_MODE Then
             lblDipSwLabel1.Text = "SW1: ON - Passive Mode ENabled (Not Recommended)"
         Else
             lblDipSwLabel1.Text = "SW1: OFF - Passive Mode DISabled"
         End If
         ' Create Message for SW2
-        If iDipSw And 64 Then
+        If iDipSw And WD_DSW_ACTIVE_MODE Then
             lblDipSwLabel2.Text = "SW2: ON - Active Mode ENabled"
         Else
             lblDipSwLabel2.Text = "SW2: OFF - Active Mode DISabled"
         End If
         ' Create Message for SW3
-        If iDipSw And 32 Then
+        If iDipSw And WD_DSW_BUZZER_DISABLE Then
             lblDipSwLabel3.Text = "SW3: ON - Buzzer is DISabled"
         Else
             lblDipSwLabel3.Text = "SW3: OFF - Buzzer is ENabled"
         End If
         ' Create Message for SW4
-        If iDipSw And 16 Then
+        If iDipSw And WD_DSW_OVERTEMP_RESET Then
             lblDipSwLabel4.Text = "SW4: ON - Reset on Over-Temp ENabled"
         Else
             lblDipSwLabel4.Text = "SW4: OFF - Reset on Over-Temp DISabled"
         End If
         ' Create Message for SW5
-        If iDipSw And 8 Then
+        If iDipSw And WD_DSW_POWER_ON_DELAY Then
             lblDipSwLabel5.Text = "SW5: ON - Power-On-Delay (POD) Extend ENabled"
         Else
             lblDipSwLabel5.Text = "SW5: OFF - Power-On-Delay (POD) Extend DISabled"
@@ -550,31 +549,31 @@ Public Class fclsMain
 
     Private Sub ShowPciSwitches(ByVal iDipSw As Integer)
         ' Create Message for SW1
-        If iDipSw And 128 Then
+        If iDipSw And WD_DSW_RLY1_TEMP_MODE Then
             lblDipSwLabel1.Text = "SW1: ON - Relay 1 activates on Over Temp"
         Else
             lblDipSwLabel1.Text = "SW1: OFF - Relay 1 Ignores Over Temp"
         End If
         ' Create Message for SW2
-        If iDipSw And 64 Then
+        If iDipSw And WD_DSW_RLY1_MODE Then
             lblDipSwLabel2.Text = "SW2: ON - Relay 1 Latches at Reset"
         Else
             lblDipSwLabel2.Text = "SW2: OFF - Relay 1 Pulses at Reset"
         End If
         ' Create Message for SW3
-        If iDipSw And 32 Then
+        If iDipSw And WD_DSW_RLY2_MODE Then
             lblDipSwLabel3.Text = "SW3: ON - Relay 2 Latches at Reset"
         Else
             lblDipSwLabel3.Text = "SW3: OFF - Relay 2 Pulses at Reset"
         End If
         ' Create Message for SW4
-        If iDipSw And 16 Then
+        If iDipSw And WD_DSW_OVERTEMP_RESET Then
             lblDipSwLabel4.Text = "SW4: ON - Reset on Over-Temp ENabled"
         Else
             lblDipSwLabel4.Text = "SW4: OFF - Reset on Over-Temp DISabled"
         End If
         ' Create Message for SW5
-        If iDipSw And 8 Then
+        If iDipSw And WD_DSW_POWER_ON_DELAY Then
             lblDipSwLabel5.Text = "SW5: ON - Power-On-Delay (POD) Extend ENabled"
         Else
             lblDipSwLabel5.Text = "SW5: OFF - Power-On-Delay (POD) Extend DISabled"
@@ -602,38 +601,38 @@ Public Class fclsMain
 
     Private Sub ShowInExSerialSwitches(ByVal iDipSw As Integer)
         ' Create Message for SW1
-        If iDipSw And 128 Then
+        If iDipSw And WD_DSW_IES_MONITOR Then
             lblDipSwLabel1.Text = "SW1: ON - Passive TxD, DTR, RTS Monitor ENabled"
         Else
             lblDipSwLabel1.Text = "SW1: OFF - Passive TxD, DTR, RTS Monitor DISabled"
         End If
         ' Create Message for SW2
-        If iDipSw And 64 Then
+        If iDipSw And WD_DSW_IES_COMMAND Then
             lblDipSwLabel2.Text = "SW2: ON - Command Mode ENabled"
         Else
             lblDipSwLabel2.Text = "SW2: OFF - Command Mode DISabled"
         End If
         ' Create Message for SW3
-        If iDipSw And 32 Then
+        If iDipSw And WD_DSW_IES_RINGMON Then
             lblDipSwLabel3.Text = "SW3: ON - RI Line Monitor ENabled"
         Else
             lblDipSwLabel3.Text = "SW3: OFF - RI Line Monitor DISabled"
         End If
         ' Create Message for SW4
-        If iDipSw And 16 Then
+        If iDipSw And WD_DSW_IES_POD Then
             lblDipSwLabel4.Text = "SW4: ON - Power-On-Delay (POD) Extend ENabled"
         Else
             lblDipSwLabel4.Text = "SW4: OFF - Power-On-Delay (POD) Extend DISabled"
         End If
         ' Create Message for SW5
-        If intWDogTypeNum = 6 Then
-            If iDipSw And 8 Then
+        If intWDogTypeNum = WDogTypes.WD_TYPE_INT_SER Then
+            If iDipSw And WD_DSW_IS_OVERTEMP_RST Then
                 lblDipSwLabel5.Text = "SW5: ON - Reset on Over-Temp ENabled"
             Else
                 lblDipSwLabel5.Text = "SW5: OFF - Reset on Over-Temp DISabled"
             End If
-        Else            ' intWDogTypeNum = 7
-            If iDipSw And 8 Then
+        Else            ' intWDogTypeNum = WD_TYPE_EXT_SER
+            If iDipSw And WD_DSW_EXS_NOTUSED Then
                 lblDipSwLabel5.Text = "SW5: ON - Not Used on External Serial"
             Else
                 lblDipSwLabel5.Text = "SW5: OFF - Not Used on External Serial"
@@ -675,19 +674,19 @@ Public Class fclsMain
                 lblDipSwLabel1.Text = "SW1-2: ON:ON - Ethernet DHCP IP"
         End Select
         ' Create Message for SW3
-        If iDipSw And 32 Then
+        If iDipSw And WD_DSW_BUZZER_DISABLE Then
             lblDipSwLabel2.Text = "SW3: ON - Buzzer DISabled"
         Else
             lblDipSwLabel2.Text = "SW3: OFF - Buzzer ENabled"
         End If
         ' Create Message for SW4
-        If iDipSw And 16 Then
+        If iDipSw And WD_DSW_OVERTEMP_RESET Then
             lblDipSwLabel3.Text = "SW4: ON - Reset on Over-Temp ENabled"
         Else
             lblDipSwLabel3.Text = "SW4: OFF - Reset on Over-Temp DISabled"
         End If
         ' Create Message for SW5
-        If iDipSw And 8 Then
+        If iDipSw And WD_DSW_POWER_ON_DELAY Then
             lblDipSwLabel4.Text = "SW5: ON - Power-On-Delay (POD) ENabled"
         Else
             lblDipSwLabel4.Text = "SW5: OFF - Power-On-Delay (POD) DISabled"
@@ -720,11 +719,11 @@ Public Class fclsMain
         Dim tempstr As String
 
         ' This handler is also raised when code sets SelectedIndex during a refresh.
-        iLastForceComeSelectIndex = lstboxComPorts.SelectedIndex
-        If iLastForceComeSelectIndex = 0 Then
+        iLastForceComSelectIndex = lstboxComPorts.SelectedIndex
+        If iLastForceComSelectIndex = 0 Then
             iForceComPortNum = 0
         Else
-            tempstr = CStr(lstboxComPorts.Items(iLastForceComeSelectIndex))
+            tempstr = CStr(lstboxComPorts.Items(iLastForceComSelectIndex))
             ' Takes the characters after "COM", up to two digits. "COM7" gives 7 and "COM12" gives
             ' 12, so only one- and two-digit port numbers are read back in full.
             tempstr = Mid(tempstr, 4, 2)
