@@ -44,9 +44,9 @@ Public Class fclsCheck_IO
 
         iWdType = fclsMain.intWDogTypeNum
 
-        ' Analog input exists only on type 5 or PCI boards. The method exits before anything is
+        ' Analog input exists only on ETH_USB or PCI boards. The method exits before anything is
         ' re-enabled.
-        If Not (iWdType = 5 Or fclsMain.boolWDogTypeIsPCI) Then
+        If Not (iWdType = WDogTypes.WD_TYPE_ETH_USB Or fclsMain.boolWDogTypeIsPCI) Then
             lblCurrentAnalog.Enabled = False
             lblCurAnalogValue.Text = "N/A"
             grboxAnalogDisplay.Enabled = False
@@ -83,7 +83,7 @@ Public Class fclsCheck_IO
             End If
         Else
             'Show  VOLTS
-            If iWdType = 5 Then
+            If iWdType = WDogTypes.WD_TYPE_ETH_USB Then
                 'EasyCard has different conversion
                 iValue = iValue * 330 / 255
             Else
@@ -91,7 +91,7 @@ Public Class fclsCheck_IO
             End If
 
             ' The Integer assignment above rounds the scaled value to hundredths of a volt. With
-            ' the 500 scale, raw 128 gives 251 and shows "2.51V". With type 5, raw 255 gives 330
+            ' the 500 scale, raw 128 gives 251 and shows "2.51V". With ETH_USB, raw 255 gives 330
             ' and shows "3.3V".
             lblCurAnalogValue.Text = (iValue / 100) & "V"
         End If
@@ -106,9 +106,9 @@ Public Class fclsCheck_IO
         Dim iResult, iValue, iExtData, iCmd As Integer
 
         iResult = WD_GetDigitalIn(wdHandle, iExtData, iValue, iCmd)
-        ' And binds tighter than Or. Bit 15 of the value, or result code 10, marks the digital
-        ' input as not available.
-        If iValue And &H8000 Or (iResult = 10) Then
+        ' And binds tighter than Or. WD_DIG_IN_ERROR in the value, or WD_INVALID_COMMAND, marks
+        ' the digital input as not available.
+        If iValue And WD_DIG_IN_ERROR Or (iResult = WDogFlags.WD_INVALID_COMMAND) Then
             lblDigitalInput.Enabled = False
             lblDigitalInputValueText.Text = "N/A"
             lblInputEdgeText.Text = "N/A"
@@ -124,13 +124,13 @@ Public Class fclsCheck_IO
 
 
             ' Bit 0 is the input level and bit 1 is the edge flag.
-            If iValue And &H1 Then
+            If iValue And WD_DIGITAL_IN_HIGH Then
                 lblDigitalInputValueText.Text = "High"
             Else
                 lblDigitalInputValueText.Text = "Low"
             End If
 
-            If iValue And &H2 Then
+            If iValue And WD_DIGITAL_IN_EDGE Then
                 lblInputEdgeText.Text = "Yes"
             Else
                 lblInputEdgeText.Text = "No"
@@ -148,7 +148,7 @@ Public Class fclsCheck_IO
         Dim iResult, iCmd, iValue As Integer
         Dim boolIsAuxOn As Boolean
 
-        If fclsMain.intWDogTypeNum = 7 Then
+        If fclsMain.intWDogTypeNum = WDogTypes.WD_TYPE_EXT_SER Then
             lblAux_PciRelay1.Enabled = False
             lblAux_PciRelay1.Text = "AUX Relay:"
             lblAux_PciRelay1Text.Text = "N/A"
@@ -164,19 +164,19 @@ Public Class fclsCheck_IO
 
                     iCmd = 0
                     If fclsMain.boolWDogTypeIsPCI Then
-                        iCmd = &H100
+                        iCmd = WD_PCI_RLY1_EN
                         ' The requested state is the opposite of the label, so the label must hold
                         ' the last read-back before the next click.
                         If lblAux_PciRelay1Text.Text = "Off" Then
-                            iCmd = iCmd Or &H1
+                            iCmd = iCmd Or WD_PCI_RLY1_ON
                         End If
 
                         'see if GARLATOR PCI
                         iResult = WD_GetSetPciRelays(wdHandle, iCmd, iValue)
                     Else
-                        iCmd = &H100
+                        iCmd = WD_AUX_RLY_EN
                         If lblAux_PciRelay1Text.Text = "Off" Then
-                            iCmd = iCmd Or &H1
+                            iCmd = iCmd Or WD_AUX_RLY_ON
                         End If
 
                         iResult = WD_GetSetAuxRelay(wdHandle, iCmd, iValue)
@@ -191,14 +191,14 @@ Public Class fclsCheck_IO
             If fclsMain.boolWDogTypeIsPCI Then
                 lblAux_PciRelay1.Text = "PCI Relay #1:"
                 iResult = WD_GetSetPciRelays(wdHandle, iCmd, iValue)
-                If iValue And &H1 Then
+                If iValue And WD_PCI_RLY1_ON Then
                     boolIsAuxOn = True
                 End If
 
             Else
                 lblAux_PciRelay1.Text = "AUX Relay:"
                 iResult = WD_GetSetAuxRelay(wdHandle, iCmd, iValue)
-                If iValue And &H1 Then
+                If iValue And WD_AUX_RLY_ON Then
                     boolIsAuxOn = True
                 End If
 
@@ -231,9 +231,9 @@ Public Class fclsCheck_IO
         Dim iResult, iCmd, iValue As Integer
         Dim boolIsRelayOn As Boolean
 
-        ' Not binds looser than =, so this section is available only for type 7 or PCI boards.
+        ' Not binds looser than =, so this section is available only for EXT_SER or PCI boards.
         ' That is the reverse of the auxiliary relay above.
-        If Not fclsMain.intWDogTypeNum = 7 And Not fclsMain.boolWDogTypeIsPCI Then
+        If Not fclsMain.intWDogTypeNum = WDogTypes.WD_TYPE_EXT_SER And Not fclsMain.boolWDogTypeIsPCI Then
             lblPwrMod_PciRelay2.Text = "PCI Relay #2:"
             lblPwrMod_PciRelay2.Enabled = False
             lblPwrMod_PciRelay2Text.Text = "N/A"
@@ -249,18 +249,17 @@ Public Class fclsCheck_IO
                 Case Else
                     iCmd = 0
                     If fclsMain.boolWDogTypeIsPCI Then
-                        iCmd = &H200
+                        iCmd = WD_PCI_RLY2_EN
                         If lblPwrMod_PciRelay2Text.Text = "Off" Then
-                            iCmd = iCmd Or &H2
+                            iCmd = iCmd Or WD_PCI_RLY2_ON
                         End If
 
                         iResult = WD_GetSetPciRelays(wdHandle, iCmd, iValue)
                     Else 'Power Module
-                        ' The power module takes 1 when shown Off and 2 when shown On.
                         If lblPwrMod_PciRelay2Text.Text = "Off" Then
-                            iCmd = 1
+                            iCmd = WD_POWERMODULE_ON
                         Else
-                            iCmd = 2
+                            iCmd = WD_POWERMODULE_OFF
                         End If
 
                         iResult = WD_GetSetPowerModule(wdHandle, iCmd, iValue)
@@ -277,7 +276,7 @@ Public Class fclsCheck_IO
                 ' reset, repeated refreshes would stack the suffixes.
                 btnPwrMod_PciRelay2_OnOff.Text = "Relay"
                 iResult = WD_GetSetPciRelays(wdHandle, iCmd, iValue)
-                If iValue And &H2 Then
+                If iValue And WD_PCI_RLY2_ON Then
                     boolIsRelayOn = True
                 End If
             Else
@@ -321,12 +320,12 @@ Public Class fclsCheck_IO
 
         iResult = WD_GetBuzzer(wdHandle, iCmd, iValue)
 
-        ' The first query returns bit &H1000 in iCmd. That bit, or type 7, disables all buzzer
-        ' control.
-        If (fclsMain.intWDogTypeNum = 7) Or (iCmd And &H1000) Then
+        ' The first query returns WD_BUZZ_DISABLE in iCmd. That bit, or EXT_SER, disables all
+        ' buzzer control.
+        If (fclsMain.intWDogTypeNum = WDogTypes.WD_TYPE_EXT_SER) Or (iCmd And WD_BUZZ_DISABLE) Then
             lblBuzzer.Enabled = False
 
-            If iCmd And &H1000 Then
+            If iCmd And WD_BUZZ_DISABLE Then
                 lblBuzzerText.Text = "Disabled!"
             Else
                 lblBuzzerText.Text = "No Buzzer"
@@ -340,7 +339,7 @@ Public Class fclsCheck_IO
             Select Case iOpt
                 Case 0 'do nothing
                 Case Else
-                    iCmd = 1 'Buzzer bit
+                    iCmd = WD_BUZZ_ON_EN 'Buzzer bit
                     ' 255 requests on and 0 requests off, with an on-time of 0.
                     If lblBuzzerText.Text = "Off" Then
                         iValue = 255
@@ -350,12 +349,12 @@ Public Class fclsCheck_IO
                     iResult = WD_SetBuzzer(wdHandle, iValue, iBzOnTime, iCmd)
             End Select
 
-            iCmd = &H10000
+            iCmd = WD_BUZZ_GET_NOT_NV
             iValue = 0
             iBzOnTime = 0
             iResult = WD_GetBuzzer(wdHandle, iCmd, iValue)
 
-            ' Any nonzero value from the &H10000 query is shown as On.
+            ' Any nonzero value from the WD_BUZZ_GET_NOT_NV query is shown as On.
             If iValue Then
                 lblBuzzerText.Text = "On"
                 btnBuzzerOnOff.Text = "Buzzer Off"
@@ -415,7 +414,7 @@ Public Class fclsCheck_IO
                 End If
             End If
 
-            iCmd = 1
+            iCmd = WD_PCI_DIG_OUT_EN
             iOutVal = CInt(numudPciDigOut.Value)
             iResult = WD_GetSetPciDigitalInOut(wdHandle, iOutVal, iInVal, iCmd)
         End If

@@ -70,7 +70,7 @@ Public Class fclsEthernet
         Me.txtboxCurGateway3.Text = CStr(gateway(3))
 
         ' Get Non-Volitile IP Address from WDog System.
-        ws = PCI_WD_DLL_Int.WD_GetIpAddresses(PCI_WD_DLL_Int.wdHandle, 1, nvIp, nvSubnet, nvGateway, reserved)
+        ws = PCI_WD_DLL_Int.WD_GetIpAddresses(PCI_WD_DLL_Int.wdHandle, PCI_WD_DLL_Int.WD_NV_IPADD_RDEN, nvIp, nvSubnet, nvGateway, reserved)
         Me.lblNvIp0.Text = CStr(nvIp(0))
         Me.lblNvIp1.Text = CStr(nvIp(1))
         Me.lblNvIp2.Text = CStr(nvIp(2))
@@ -247,10 +247,10 @@ Public Class fclsEthernet
 
         ' Set IP Addresses and Gateway Addresses if check boxes are checked.
         Dim fieldToChg As Integer = 0
-        ' Bit 1 asks the board to apply the typed addresses now and bit 2 asks it to store them in
-        ' NV memory; with both boxes checked fieldToChg is 3 and one call does both.
-        If Me.chboxActiveCurIp.Checked = True Then fieldToChg = fieldToChg Or &H1
-        If Me.chboxSaveNvIp.Checked = True Then fieldToChg = fieldToChg Or &H2
+        ' WD_IP_ACTIVATE_NOW asks the board to apply the typed addresses now and WD_NV_IPADD_WREN
+        ' asks it to store them in NV memory; with both boxes checked one call does both.
+        If Me.chboxActiveCurIp.Checked = True Then fieldToChg = fieldToChg Or PCI_WD_DLL_Int.WD_IP_ACTIVATE_NOW
+        If Me.chboxSaveNvIp.Checked = True Then fieldToChg = fieldToChg Or PCI_WD_DLL_Int.WD_NV_IPADD_WREN
         If Not fieldToChg = 0 Then
             ' CByte accepts these because each box was checked on Leave to hold 0 to 255.
             ip(0) = CByte(Me.txtboxCurIp0.Text)
@@ -271,14 +271,14 @@ Public Class fclsEthernet
         ' Clear Non-Volatile IP Addresses and Gateway if check-box is checked.
         If Me.chboxClrNvIpData.Checked = True Then
             For i = 0 To 3
-                ip(i) = CByte(0)
-                subnet(i) = CByte(0)
-                gateway(i) = CByte(0)
+                ip(i) = 0
+                subnet(i) = 0
+                gateway(i) = 0
             Next i
-            ' Field 2 with all-zero arrays writes zeros over the stored addresses only, leaving
-            ' the active ones alone. This runs after the save step, so a clear would undo a save
-            ' made in the same click.
-            ws = PCI_WD_DLL_Int.WD_SetIpAddresses(PCI_WD_DLL_Int.wdHandle, 2, ip, subnet, gateway, nv)
+            ' WD_NV_IPADD_WREN with all-zero arrays writes zeros over the stored addresses only,
+            ' leaving the active ones alone. This runs after the save step, so a clear would undo a
+            ' save made in the same click.
+            ws = PCI_WD_DLL_Int.WD_SetIpAddresses(PCI_WD_DLL_Int.wdHandle, PCI_WD_DLL_Int.WD_NV_IPADD_WREN, ip, subnet, gateway, nv)
         End If
 
         ' Set Non-Volitile Port Number if check-box is checked.
@@ -286,7 +286,7 @@ Public Class fclsEthernet
             ' The Leave check limited this text to a 16-bit value, and 55108 is put back when it
             ' fails.
             i = CInt(Val(Me.txtboxNvPortNum.Text))
-            ws = PCI_WD_DLL_Int.WD_GetSetNvUdpPortNum(PCI_WD_DLL_Int.wdHandle, 1, i, nv)
+            ws = PCI_WD_DLL_Int.WD_GetSetNvUdpPortNum(PCI_WD_DLL_Int.wdHandle, PCI_WD_DLL_Int.WD_NV_UDP_PORT_WREN, i, nv)
         End If
     End Sub
 

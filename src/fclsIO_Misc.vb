@@ -35,7 +35,7 @@ Public Class fclsIO_Misc
 
         ' Set Buzz control to do not change
         radbutBuzDisNoCh.Checked = True
-        If fclsMain.intWDogTypeNum = 7 Then 'Device type is Ext Serial
+        If fclsMain.intWDogTypeNum = PCI_WD_DLL_Int.WDogTypes.WD_TYPE_EXT_SER Then 'Device type is Ext Serial
             txtboxResetBuzzTime.Enabled = False
             txtboxResetBuzzTime.Text = "N/A"
             lblBuzzTimeSecs.Text = "N/A-ExtSer"
@@ -58,9 +58,9 @@ Public Class fclsIO_Misc
             End If
             txtboxResetBuzzTime.Text = intBuzzTime
 
-            ' Bit 8192 reports the stored disable. The save path writes that same bit, but only
-            ' together with 32768.
-            If (intBuzzCtrl And 8192) Then
+            ' WD_BUZZ_NV_DISABLE reports the stored disable. The save path writes that same bit,
+            ' but only together with WD_BUZZ_NV_CNTL_EN.
+            If (intBuzzCtrl And PCI_WD_DLL_Int.WD_BUZZ_NV_DISABLE) Then
                 lblBuzzerDisabled.Text = "Yes"
             Else
                 lblBuzzerDisabled.Text = "No"
@@ -78,7 +78,7 @@ Public Class fclsIO_Misc
         intRet = PCI_WD_DLL_Int.WD_GetSetNvRelayPulse(PCI_WD_DLL_Int.wdHandle, 0, 0, intCurRelayPulse)
         ' This return code means the firmware has no NV relay pulse. The time boxes are left as
         ' N/A and cannot be saved.
-        If intRet = -16777212 Then 'If not defined in Firmware
+        If intRet = PCI_WD_DLL_Int.WDogFlags.WD_SERIAL_FIRMWARE_ERROR Then 'If not defined in Firmware
             txtboxRelayTime.Text = "N/A"
             lblCurrentResetPulse.Text = "N/A"
             chboxResetRelayPulse.Enabled = False
@@ -107,10 +107,11 @@ Public Class fclsIO_Misc
         radbutNvEdgeEnableNoChange.Checked = True
         intRet = PCI_WD_DLL_Int.WD_GetDigitalIn(PCI_WD_DLL_Int.wdHandle, intDigInNum, intDigInStatus, _
                                                                 intDigInEdge)
-        ' Either status bit 32768 or return code 10 means edge enable is unsupported. The shown
-        ' state comes from bit 64, while a save writes 32 and 16.
-        If (intDigInStatus And 32768) Or _
-                        intRet = 10 Then
+        ' Either status bit WD_DIG_IN_ERROR or WD_INVALID_COMMAND means edge enable is
+        ' unsupported. The shown state comes from WD_DIG_IN_NVEDGE_ACT, while a save writes
+        ' WD_DIG_IN_NVWR_EN and WD_DIG_IN_NVEDGE.
+        If (intDigInStatus And PCI_WD_DLL_Int.WD_DIG_IN_ERROR) Or _
+                        intRet = PCI_WD_DLL_Int.WDogFlags.WD_INVALID_COMMAND Then
             lblNvEdgeEnabledText.Text = "N/A"
             lblNvEdgeEnabledText.Enabled = False
             grpboxNvEdgeChange.Enabled = False
@@ -120,7 +121,7 @@ Public Class fclsIO_Misc
             grpboxNvEdgeChange.Enabled = True
         End If
 
-        If intDigInStatus And 64 Then
+        If intDigInStatus And PCI_WD_DLL_Int.WD_DIG_IN_NVEDGE_ACT Then
             lblNvEdgeEnabledText.Text = "Yes"
         Else
             lblNvEdgeEnabledText.Text = "No"
@@ -136,9 +137,9 @@ Public Class fclsIO_Misc
         Dim intAuxRelayCmd As Integer = 0
         radbutAuxAtResetNoChange.Checked = True
         intRet = PCI_WD_DLL_Int.WD_GetSetAuxRelay(PCI_WD_DLL_Int.wdHandle, intAuxRelayCmd, intAuxRelayStat)
-        ' Return code 10 means the AUX relay command is unsupported. Bits 2 and 4 match the reset
-        ' options written at save.
-        If intRet = 10 Then
+        ' WD_INVALID_COMMAND means the AUX relay command is unsupported. The pulse and latch bits
+        ' match the reset options written at save.
+        If intRet = PCI_WD_DLL_Int.WDogFlags.WD_INVALID_COMMAND Then
             lblAuxRelayAtResetText.Text = "N/A"
             lblAuxRelayAtResetText.Enabled = False
             grpboxAuxRelayAtReset.Enabled = False
@@ -146,9 +147,9 @@ Public Class fclsIO_Misc
             lblAuxRelayAtResetText.Enabled = True
             grpboxAuxRelayAtReset.Enabled = True
 
-            If intAuxRelayStat And 2 Then
+            If intAuxRelayStat And PCI_WD_DLL_Int.WD_AUX_RLY_PULSE Then
                 lblAuxRelayAtResetText.Text = "PULSE"
-            ElseIf intAuxRelayStat And 4 Then
+            ElseIf intAuxRelayStat And PCI_WD_DLL_Int.WD_AUX_RLY_LATCH Then
                 lblAuxRelayAtResetText.Text = "LATCH"
             Else
                 lblAuxRelayAtResetText.Text = "OFF"
@@ -162,10 +163,10 @@ Public Class fclsIO_Misc
         lblAuxRelayPowOnInvertText.Enabled = True
         radbutAuxRelayInvertPonNoChange.Checked = True
         grpboxAuxInvertAtPON.Enabled = True
-        ' Only a zero return reads bit 128 from the AUX status. Otherwise PCI boards read bit 32
-        ' from the PCI relays, and all other boards show N/A.
+        ' Only a zero return reads the invert bit from the AUX status. Otherwise PCI boards read
+        ' the NV invert bit from the PCI relays, and all other boards show N/A.
         If intRet = 0 Then 'Aux Relay was supported
-            If intAuxRelayStat And 128 Then
+            If intAuxRelayStat And PCI_WD_DLL_Int.WD_AUX_RLY_INVRT Then
                 lblAuxRelayPowOnInvertText.Text = "Yes"
             Else
                 lblAuxRelayPowOnInvertText.Text = "No"
@@ -174,7 +175,7 @@ Public Class fclsIO_Misc
             lblAuxRelayPowOnInvert.Text = "Relay1 Power On Invert"
             grpboxAuxInvertAtPON.Text = "PCI Relay1 Invert @ Power Up"
             intRet = PCI_WD_DLL_Int.WD_GetSetPciRelays(PCI_WD_DLL_Int.wdHandle, intAuxRelayCmd, intAuxRelayStat)
-            If intAuxRelayStat And 32 Then
+            If intAuxRelayStat And PCI_WD_DLL_Int.WD_PCI_NV_INVRT Then
                 lblAuxRelayPowOnInvertText.Text = "Yes"
             Else
                 lblAuxRelayPowOnInvertText.Text = "No"
@@ -191,7 +192,7 @@ Public Class fclsIO_Misc
 
         ' Ext Serial boards keep "N/A" in this box. Without this exit, validation would replace it
         ' with 0.
-        If fclsMain.intWDogTypeNum = 7 Then Exit Sub
+        If fclsMain.intWDogTypeNum = PCI_WD_DLL_Int.WDogTypes.WD_TYPE_EXT_SER Then Exit Sub
 
         If fclsValidate.Validate8BitInput(txtboxResetBuzzTime.Text) Then
             intBuzzTime = txtboxResetBuzzTime.Text
@@ -234,17 +235,18 @@ Public Class fclsIO_Misc
         intCtrl = 0
         intNewData = 0
         If chboxSaveNvBuzzer.Checked Then
-            intCtrl = intCtrl Or 2
+            intCtrl = intCtrl Or PCI_WD_DLL_Int.WD_BUZZ_NV_WREN
             ' This relies on the Leave handler having left a valid number in the box.
             intNewData = txtboxResetBuzzTime.Text
         End If
 
         'Buzzer Disable control
         If radbutBuzDisYes.Checked Or radbutBuzDisNo.Checked Then
-            ' 32768 tells the board to apply the disable bit. Without it, 8192 is not applied.
-            intCtrl = intCtrl Or 32768
+            ' WD_BUZZ_NV_CNTL_EN tells the board to apply the disable bit. Without it,
+            ' WD_BUZZ_NV_DISABLE is not applied.
+            intCtrl = intCtrl Or PCI_WD_DLL_Int.WD_BUZZ_NV_CNTL_EN
             If radbutBuzDisYes.Checked Then
-                intCtrl = intCtrl Or 8192
+                intCtrl = intCtrl Or PCI_WD_DLL_Int.WD_BUZZ_NV_DISABLE
             End If
         End If
 
@@ -261,7 +263,7 @@ Public Class fclsIO_Misc
         '-----------------------
         If chboxResetRelayPulse.Checked Then
             intNewData = txtboxRelayTime.Text
-            intRet = PCI_WD_DLL_Int.WD_GetSetNvRelayPulse(PCI_WD_DLL_Int.wdHandle, 1, _
+            intRet = PCI_WD_DLL_Int.WD_GetSetNvRelayPulse(PCI_WD_DLL_Int.wdHandle, PCI_WD_DLL_Int.WD_RLY_PLS_WREN, _
                                                                 intNewData, intStatus)
         End If
         chboxResetRelayPulse.Checked = False
@@ -269,9 +271,9 @@ Public Class fclsIO_Misc
 
         'Digital In NV Edge Enable control
         If radbutNvEdgeEnableYes.Checked Or radbutNvEdgeEnableNo.Checked Then
-            intCtrl = 32
+            intCtrl = PCI_WD_DLL_Int.WD_DIG_IN_NVWR_EN
             If radbutNvEdgeEnableYes.Checked Then
-                intCtrl = intCtrl Or 16
+                intCtrl = intCtrl Or PCI_WD_DLL_Int.WD_DIG_IN_NVEDGE
             End If
 
             intRet = PCI_WD_DLL_Int.WD_GetDigitalIn(PCI_WD_DLL_Int.wdHandle, intStatus, intStatus, intCtrl)
@@ -284,33 +286,32 @@ Public Class fclsIO_Misc
         If fclsMain.boolWDogTypeIsPCI And Not grpboxAuxRelayAtReset.Enabled Then
             If radbutAuxRelayInvertPonYes.Checked Or _
                               radbutAuxRelayInvertPonNo.Checked Then
-                ' 2080 is 2048 Or 32. Adding 16 selects invert.
-                intAuxCtrl = 2080
+                intAuxCtrl = PCI_WD_DLL_Int.WD_PCI_INVRT_EN Or PCI_WD_DLL_Int.WD_PCI_NV_INVRT
                 If radbutAuxRelayInvertPonYes.Checked Then
-                    intAuxCtrl = intAuxCtrl Or 16
+                    intAuxCtrl = intAuxCtrl Or PCI_WD_DLL_Int.WD_PCI_INVRT_ON
                 End If
                 intRet = PCI_WD_DLL_Int.WD_GetSetPciRelays(PCI_WD_DLL_Int.wdHandle, intAuxCtrl, intStatus)
             End If
         Else 'Onboard hardware, or a PCI card whose firmware has the AUX relay
             'Reset option
             If Not radbutAuxAtResetNoChange.Checked Then
-                ' 512 asks for the reset option to be written. With neither 2 nor 4 set, it stores
-                ' Do Nothing.
-                intAuxCtrl = 512
+                ' WD_AUX_RLY_RST_EN asks for the reset option to be written. With neither pulse nor
+                ' latch set, it stores Do Nothing.
+                intAuxCtrl = PCI_WD_DLL_Int.WD_AUX_RLY_RST_EN
                 If radbutAuxAtResetPulse.Checked Then
-                    intAuxCtrl = intAuxCtrl Or 2
+                    intAuxCtrl = intAuxCtrl Or PCI_WD_DLL_Int.WD_AUX_RLY_PULSE
                 End If
                 If radbutAuxAtResetLatchOn.Checked Then
-                    intAuxCtrl = intAuxCtrl Or 4
+                    intAuxCtrl = intAuxCtrl Or PCI_WD_DLL_Int.WD_AUX_RLY_LATCH
                 End If
             End If
 
             'Power on invert
             If radbutAuxRelayInvertPonYes.Checked Or _
                       radbutAuxRelayInvertPonNo.Checked Then
-                intAuxCtrl = intAuxCtrl Or 2048
+                intAuxCtrl = intAuxCtrl Or PCI_WD_DLL_Int.WD_AUX_RLY_INVRT_EN
                 If radbutAuxRelayInvertPonYes.Checked Then
-                    intAuxCtrl = intAuxCtrl Or 128
+                    intAuxCtrl = intAuxCtrl Or PCI_WD_DLL_Int.WD_AUX_RLY_INVRT
                 End If
             End If
 

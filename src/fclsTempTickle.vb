@@ -63,7 +63,7 @@ Public Class fclsTempTickle
         Dim iOption As Integer
 
         'First validate the option - Firmware compatability
-        If fclsMain.intWDogTypeNum <> 1 Then
+        If fclsMain.intWDogTypeNum <> WDogTypes.WD_TYPE_USB_V1 Then
             opt = 1
         ElseIf (fclsMain.intWDogVersionMajor < 3 Or (fclsMain.intWDogVersionMajor = 3 And fclsMain.intWDogVersionMinor < 10)) Then
             opt = 1
@@ -98,9 +98,7 @@ Public Class fclsTempTickle
             chkboxBuzzTemp1.Checked = False
             chkboxBuzzTemp2.Checked = False
 
-            ' Option bits read back from the board: &H10 option enabled, &H1 buzzer Temp1, &H2 aux
-            ' relay Temp1, &H4 buzzer Temp2, &H8 reset relay Temp2.
-            If ((iOption And &H10) <> 0) Then 'If Option ENabled
+            If ((iOption And WD_LOWTEMP_ACTIVE) <> 0) Then 'If Option ENabled
                 lblOptionStatusText.Text = "ENabled"
                 lblOptionStatusText.ForeColor = Color.ForestGreen
             Else
@@ -112,10 +110,10 @@ Public Class fclsTempTickle
                 txtboxHysTemp.Text = iHysterTemp
             End If
 
-            If ((iOption And &H2) <> 0) Then chkboxTemp1AuxRelay.Checked = True
-            If ((iOption And &H8) <> 0) Then chkboxResetRelayTemp2.Checked = True
-            If ((iOption And &H1) <> 0) Then chkboxBuzzTemp1.Checked = True
-            If ((iOption And &H4) <> 0) Then chkboxBuzzTemp2.Checked = True
+            If ((iOption And WD_LOWTEMP1_AUXEN) <> 0) Then chkboxTemp1AuxRelay.Checked = True
+            If ((iOption And WD_LOWTEMP2_RSTEN) <> 0) Then chkboxResetRelayTemp2.Checked = True
+            If ((iOption And WD_LOWTEMP1_BUZEN) <> 0) Then chkboxBuzzTemp1.Checked = True
+            If ((iOption And WD_LOWTEMP2_BUZEN) <> 0) Then chkboxBuzzTemp2.Checked = True
         End If
     End Sub
 
@@ -274,41 +272,36 @@ Public Class fclsTempTickle
     End Sub
 
     Private Sub btnSaveData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnSaveData.Click
-        Dim iErrNo, iFcn, iVal As Integer
+        Dim iErrNo, iVal As Integer
 
         'Write Marked Data to Hardware "RAM"
-        iFcn = 0
         If chboxClearResetCount.Checked Then
             ' Unticked before writing, so a second click on Save does not clear or write again.
             chboxClearResetCount.Checked = False        'Disable Button - Prevent trying to clear multiple times
-            iFcn = 1
-            iErrNo = WD_GetResetCount(wdHandle, iFcn, iVal)
+            iErrNo = WD_GetResetCount(wdHandle, WD_CLEAR_RST_CNT, iVal)
         End If
 
-        iFcn = 0
         If chboxNvTempOffet.Checked Then
             chboxNvTempOffet.Checked = False        'Disable Button - Prevent trying to set multiple times
-            ' Function 1 writes; the reads in UpdateTempTicklePage pass 0.
-            iFcn = 1
-            iErrNo = WD_GetSetNvTempOffset(wdHandle, iFcn, iNvOffset, iVal)
+            ' WD_TEMP_OFF_WREN writes; the reads in UpdateTempTicklePage pass 0.
+            iErrNo = WD_GetSetNvTempOffset(wdHandle, WD_TEMP_OFF_WREN, iNvOffset, iVal)
         End If
 
         If grpbxLowTmpOpt.Enabled Then
             'Determine and Set the Low Temp Option
             If radbutClearOpt.Checked Then
-                ' &H80 asks the board to clear the low temp option.
-                iVal = &H80
+                iVal = WD_LOWTEMP_OPTCLR
                 WD_GetSetNvLowTempOption(wdHandle, iVal, iLowTemp1, iLowTemp2, iHysterTemp)
             ElseIf radbutEnable.Checked Then
                 iVal = 0
-                If chkboxBuzzTemp1.Checked Then iVal = iVal Or &H1
-                If chkboxBuzzTemp2.Checked Then iVal = iVal Or &H4
-                If chkboxTemp1AuxRelay.Checked Then iVal = iVal Or &H2
-                If chkboxResetRelayTemp2.Checked Then iVal = iVal Or &H8
-                ' With nothing ticked, Enable writes nothing to the board. Otherwise &H8000 is
-                ' added to the action bits.
+                If chkboxBuzzTemp1.Checked Then iVal = iVal Or WD_LOWTEMP1_BUZEN
+                If chkboxBuzzTemp2.Checked Then iVal = iVal Or WD_LOWTEMP2_BUZEN
+                If chkboxTemp1AuxRelay.Checked Then iVal = iVal Or WD_LOWTEMP1_AUXEN
+                If chkboxResetRelayTemp2.Checked Then iVal = iVal Or WD_LOWTEMP2_RSTEN
+                ' With nothing ticked, Enable writes nothing to the board. Otherwise
+                ' WD_LOWTEMP_WREN is added to the action bits.
                 If iVal Then
-                    iVal = iVal Or &H8000
+                    iVal = iVal Or WD_LOWTEMP_WREN
                     WD_GetSetNvLowTempOption(wdHandle, iVal, iLowTemp1, iLowTemp2, iHysterTemp)
                 End If
             End If

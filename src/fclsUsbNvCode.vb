@@ -161,7 +161,7 @@ Partial Public Class fclsUsbNvCode
         Dim val As Integer
 
         'Send a request to Set the new USBCODES 0..7
-        val = WD_GetSetNvUserCode(wdHandle, 1, bNewCodes, bCurCodes)
+        val = WD_GetSetNvUserCode(wdHandle, WD_USE_CODE_WREN, bNewCodes, bCurCodes)
 
         ' This shows whatever bCurCodes holds after the set call, and redisplays bNewCodes in the
         ' current base.
