@@ -6,19 +6,19 @@ Module fclsValidate
     Public Function Validate16BitInput(ByVal s As String) As Boolean
         ' for validation of input string being a number between 0x0000 and 0xffff (0 - 65535)
 
-        Dim strNumber As Integer
+        Dim iNumber As Integer
 
         ' IsNumeric also accepts forms such as "&HFF" and "2.5", and CInt turns them into 255 and
         ' 2 (rounding to even), so both pass.
         If IsNumeric(s) AndAlso Math.Abs(CDbl(s)) < Integer.MaxValue Then
-            strNumber = CInt(s)
+            iNumber = CInt(s)
         Else
             ' The -1 sentinel lets the single range test below reject non-numeric input, numbers
             ' too large for CInt (such as "9E9") and negative input.
-            strNumber = -1
+            iNumber = -1
         End If
 
-        If (strNumber < 0) Or (strNumber > &HFFFF) Then
+        If (iNumber < 0) Or (iNumber > &HFFFF) Then
             Beep()
             MessageBox.Show("Value must be Numeric between 0 and 65535 (0xFFFF)!", "Input Error", _
                             MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -33,15 +33,15 @@ Module fclsValidate
     Public Function Validate8BitInput(ByVal s As String) As Boolean
         ' for validation of input string being a number between 0x00 and 0xff (0 - 255)
 
-        Dim strNumber As Integer
+        Dim iNumber As Integer
 
         If IsNumeric(s) AndAlso Math.Abs(CDbl(s)) < Integer.MaxValue Then
-            strNumber = CInt(s)
+            iNumber = CInt(s)
         Else
-            strNumber = -1
+            iNumber = -1
         End If
 
-        If (strNumber < 0) Or (strNumber > &HFF) Then
+        If (iNumber < 0) Or (iNumber > &HFF) Then
             Beep()
             MessageBox.Show("Value must be Numeric between 0 and 255 (0xFF)!", "Input Error", _
                             MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -57,7 +57,7 @@ Module fclsValidate
     Public Function Validate8BitHexInput(ByVal s As String) As Boolean
         ' for validation of input string being a hex number between 0x00 and 0xff (0 - 255)
 
-        Dim strNumber As Integer
+        Dim iNumber As Integer
         Dim val As Char
         Dim val2 As Char
 
@@ -73,12 +73,12 @@ Module fclsValidate
         End If
 
         If System.Uri.IsHexDigit(val) And System.Uri.IsHexDigit(val2) Then
-            If Not Integer.TryParse(s, Globalization.NumberStyles.AllowHexSpecifier, Nothing, strNumber) Then strNumber = -1
+            If Not Integer.TryParse(s, Globalization.NumberStyles.AllowHexSpecifier, Nothing, iNumber) Then iNumber = -1
         Else
-            strNumber = -1
+            iNumber = -1
         End If
 
-        If (strNumber < 0) Or (strNumber > &HFF) Then
+        If (iNumber < 0) Or (iNumber > &HFF) Then
             Beep()
             MessageBox.Show("Value must be Hex Numeric between 0 and FF!", "Input Error", _
                             MessageBoxButtons.OK, MessageBoxIcon.Error)
